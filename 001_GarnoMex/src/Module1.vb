@@ -61,7 +61,7 @@ ByVallpszResourceFile As String, ByVal lpszFontFile As String, ByVal lpszCurrent
                 Catch ex As Exception
                 End Try
             Else
-                Dim ExecutingPath As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().CodeBase)
+                Dim ExecutingPath As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
                 Dim p As New Process()
                 p.StartInfo.FileName = System.IO.Path.Combine(ExecutingPath, "GarnoMex.exe")
 

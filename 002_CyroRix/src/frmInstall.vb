@@ -192,7 +192,7 @@ Public Class frmInstall
                             If r.Name = "CalvavioFramework" Then
                                 'Detta är en uppgradering av Calvavio Start
                                 Me.ProgressLabel.Text = "Uppgraderar Calvavio Start, version " & Version
-                                LocalZipFile = m_Path.TrimEnd("\"c) & "\CalvavioFramework.zip"
+                                LocalZipFile = IO.Path.Combine(m_Path, "CalvavioFramework.zip")
                             Else
                                 Dim DisplayName As String
                                 If r.IsDisplayNameNull Then
@@ -201,7 +201,7 @@ Public Class frmInstall
                                     DisplayName = r.DisplayName
                                 End If
                                 Me.ProgressLabel.Text = "Uppgraderar " & DisplayName & ", version " & Version
-                                LocalZipFile = m_Path.TrimEnd("\"c) & "\" & r.Name & "\" & Version & ".zip"
+                                LocalZipFile = IO.Path.Combine(m_Path, r.Name, Version & ".zip")
                                 'Vid uppdateringar av alla andra uppdateringar än CalvavioFramework så smäller vi på lite info för privateBath
                                 r.PrivatePath = r.Name & "/" & r._Assembly
                             End If
@@ -216,7 +216,7 @@ Public Class frmInstall
                                 ' Any failure while removing reports is ignored, so the download
                                 ' still runs.
                                 If r.Name = "CalvavioReports" Then
-                                    Dim ReportFolder As String = m_Path.TrimEnd("\"c) & "\" & r.Name & "\Rapporter"
+                                    Dim ReportFolder As String = IO.Path.Combine(m_Path, r.Name, "Rapporter")
                                     If Directory.Exists(IO.Path.GetDirectoryName(ReportFolder)) = True Then
                                         Directory.Delete(ReportFolder, True)
                                     End If
@@ -296,16 +296,16 @@ Public Class frmInstall
             Try
                 ' The old file's attributes are reset first so a read-only copy can still be
                 ' deleted. A failure here is ignored and the write below is still tried.
-                If File.Exists(m_Path.TrimEnd & "\AppversionsNova.xml") Then
-                    File.SetAttributes(m_Path.TrimEnd & "\AppversionsNova.xml", FileAttributes.Normal)
-                    File.Delete(m_Path.TrimEnd & "\AppversionsNova.xml")
+                If File.Exists(IO.Path.Combine(m_Path, "AppversionsNova.xml")) Then
+                    File.SetAttributes(IO.Path.Combine(m_Path, "AppversionsNova.xml"), FileAttributes.Normal)
+                    File.Delete(IO.Path.Combine(m_Path, "AppversionsNova.xml"))
                 End If
             Catch ex As Exception
 
             End Try
             Try
                 ' A failed write is only reported. The updates already installed stay in place.
-                m_Apps.WriteXml(m_Path.TrimEnd & "\AppversionsNova.xml")
+                m_Apps.WriteXml(IO.Path.Combine(m_Path, "AppversionsNova.xml"))
             Catch ex As Exception
                 MessageBox.Show("Misslyckades med att spara applikationsinformation. CalvavioNova kommer inte att kunna hitta Vitecs applikationer lokalt." & vbCrLf & vbCrLf & "Felmeddelande: " & ex.Message, "Calvavio Start, fel vid uppstart", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End Try

@@ -76,7 +76,7 @@ Public Class frmSplash
 
 	Private Declare Auto Function SendMessage Lib "user32.dll" Alias "SendMessage" (ByVal hWnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As String) As Integer
 
-	Private Declare Auto Function FindWindow Lib "user32.dll" Alias "FindWindow" (ByVal lpClassName As String, ByVal lpWindowName As String) As IntPtr
+	Private Declare Auto Function FindWindow Lib "user32.dll" Alias "FindWindow" (<MarshalAs(UnmanagedType.LPTStr)> ByVal lpClassName As String, ByVal lpWindowName As String) As IntPtr
 
 	Private Declare Auto Function GetWindowPlacement Lib "user32.dll" Alias "GetWindowPlacement" (ByVal hWnd As IntPtr, ByRef lpwndpl As WINDOWPLACEMENT) As Integer
 
@@ -169,9 +169,8 @@ Public Class frmSplash
 			path = path.Substring(0, intLocation)
 		End If
 
-		' Then substitute slashes with backslashes.
-		path = path.Replace("/", "\")
-		path = path.Replace("file:\\\", "")
+		' Then turn the file URL into a local path (with backslashes on Windows).
+		path = New Uri(path).LocalPath
 
 		If Not AllowMultipleinstances Then
 
@@ -321,7 +320,7 @@ Public Class frmSplash
 			' If the file is missing, m_dsApps stays an empty dataset. Its zero rows then differ
 			' from any non-empty server list, so every app is installed.
 			m_dsApps = New CustomerCurrentVersionsExDS
-			m_dsApps.ReadXml(path & "\AppversionsNova.xml")
+			m_dsApps.ReadXml(IO.Path.Combine(path, "AppversionsNova.xml"))
 		Catch ex As Exception
 			Me.lblProgress.Text = "Hittade inga befintliga versioner"
 		End Try
@@ -407,7 +406,7 @@ Public Class frmSplash
 		' Start Calvavio Start
 		Dim process As New Process()
 		' The working directory is the install folder, so the child resolves relative paths there.
-		process.StartInfo.FileName = path & "\CalvavioFramework.exe"
+		process.StartInfo.FileName = IO.Path.Combine(path, "CalvavioFramework.exe")
 		process.StartInfo.WorkingDirectory = path
 		process.StartInfo.WindowStyle = ProcessWindowStyle.Normal
 		' Start does not wait for the child. Disposing the form passed to Application.Run right

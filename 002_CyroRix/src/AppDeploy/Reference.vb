@@ -131,7 +131,7 @@ Namespace AppDeploy
         '''<remarks/>
         Public Sub New()
             MyBase.New
-            Me.Url = "https://dotnettools.example/AppDeploy/AppDeployWS.asmx"
+            Me.Url = Global.CyroRix.My.MySettings.Default.CyroRix_AppDeploy_AppDeployWS
             ' For an address that passes IsLocalFileSystemWebService, default credentials are
             ' switched on but the flag stays false, so a later Url change can undo them. For any
             ' other address the flag is set to true, and the Url setter will then never touch
