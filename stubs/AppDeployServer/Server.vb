@@ -135,6 +135,7 @@ Module Server
     ' Zips packages\Name\Version of the data folder and sends it; 404 when there is none.
     Private Sub SendPackage(ByVal context As HttpListenerContext)
         Dim query As Specialized.NameValueCollection = context.Request.QueryString
+        Console.WriteLine("GET " & query("Name") & " " & query("Version"))
         Dim folder As String = Path.Combine(m_Data, "packages", query("Name"), query("Version"))
         If Not Directory.Exists(folder) Then
             context.Response.StatusCode = 404

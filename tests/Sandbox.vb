@@ -1,0 +1,174 @@
+Imports System.IO
+Imports System.Threading
+Imports System.Xml
+Imports Xunit
+
+''' <summary>
+''' One run of the programs as a user starts them: a copy of the launcher's install folder, and a
+''' home folder (with its isolated storage) and a Mono registry of its own. The windows the runs
+''' open are found and answered with xdotool; whatever a test started is ended at Dispose.
+''' </summary>
+Public Class Sandbox
+    Implements IDisposable
+
+    Public Shared ReadOnly RepoRoot As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", ".."))
+    Public ReadOnly Root As String = Path.Combine(Path.GetTempPath(), "calvavio-" & Guid.NewGuid().ToString("N"))
+    Public ReadOnly InstallFolder As String = Path.Combine(Root, "install")
+    Public ReadOnly Home As String = Path.Combine(Root, "home")
+    Public ReadOnly Registry As String = Path.Combine(Root, "registry")
+    Private m_Server As Process
+    Private m_ServerLines As New List(Of String)
+
+    Public Sub New()
+        Dim built As String = Path.Combine(RepoRoot, "002_CyroRix", "src", "bin", "Debug", "net48")
+        Directory.CreateDirectory(InstallFolder)
+        Directory.CreateDirectory(Home)
+        For Each name As String In New String() {"CyroRix.exe", "CyroRix.exe.config", "libuser32.so", "CalvavioFramework.exe"}
+            File.Copy(Path.Combine(built, name), Path.Combine(InstallFolder, name))
+        Next
+    End Sub
+
+    ' Writes a value in the run's Mono registry, under HKEY_LOCAL_MACHINE.
+    Public Sub SetRegistryValue(ByVal key As String, ByVal name As String, ByVal value As String)
+        Dim folder As String = Path.Combine(Registry, "LocalMachine", key.ToLowerInvariant().Replace("\", "/"))
+        Directory.CreateDirectory(folder)
+        File.WriteAllText(Path.Combine(folder, "values.xml"), "<values><value name=""" & name & """ type=""string"">" & value & "</value></values>")
+    End Sub
+
+    Public Sub SetLicenceInRegistry(ByVal licence As String)
+        SetRegistryValue("Software\Calvavio Fastighetssystem AB\Vsoc\Settings", "LicenseNumber", licence)
+    End Sub
+
+    ' Sets an appSettings value, or with a null key the deploy server's address, in the launcher's config.
+    Public Sub SetConfig(ByVal key As String, ByVal value As String)
+        Dim file As String = Path.Combine(InstallFolder, "CyroRix.exe.config")
+        Dim config As New XmlDocument()
+        config.Load(file)
+        If key Is Nothing Then
+            config.SelectSingleNode("//setting[@name='CyroRix_AppDeploy_AppDeployWS']/value").InnerText = value
+        Else
+            CType(config.SelectSingleNode("//appSettings/add[@key='" & key & "']"), XmlElement).SetAttribute("value", value)
+        End If
+        config.Save(file)
+    End Sub
+
+    Private Function Start(ByVal program As String, ByVal arguments As String, ByVal folder As String) As Process
+        Dim info As New ProcessStartInfo("mono", """" & program & """ " & arguments)
+        info.UseShellExecute = False
+        info.WorkingDirectory = folder
+        info.EnvironmentVariables("HOME") = Home
+        info.EnvironmentVariables("XDG_CONFIG_HOME") = Path.Combine(Home, ".config")
+        info.EnvironmentVariables("XDG_DATA_HOME") = Path.Combine(Home, ".local", "share")
+        info.EnvironmentVariables("MONO_REGISTRY_PATH") = Registry
+        Return Process.Start(info)
+    End Function
+
+    ' Starts the launcher from its install folder, as its shortcut does.
+    Public Function StartLauncher() As Process
+        Return Start(Path.Combine(InstallFolder, "CyroRix.exe"), "", InstallFolder)
+    End Function
+
+    ' Runs the launcher and asserts that it ends on its own.
+    Public Sub RunLauncher()
+        Dim launcher As Process = StartLauncher()
+        Assert.True(launcher.WaitForExit(60000), "the launcher did not end")
+    End Sub
+
+    Public Function RunGarnoMex(ByVal arguments As String) As Process
+        Dim program As String = Path.Combine(RepoRoot, "001_GarnoMex", "src", "bin", "Debug", "net48", "GarnoMex.exe")
+        Dim garnoMex As Process = Start(program, arguments, Root)
+        Assert.True(garnoMex.WaitForExit(30000), "GarnoMex did not end")
+        Return garnoMex
+    End Function
+
+    ' Starts the deploy server's stand-in on a free port with the given data folder and points the
+    ' launcher at it.
+    Public Sub StartServer(ByVal data As String)
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port As Integer = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        Dim program As String = Path.Combine(RepoRoot, "stubs", "AppDeployServer", "bin", "Debug", "net48", "AppDeployServer.exe")
+        Dim info As New ProcessStartInfo("mono", """" & program & """ " & port & " """ & data & """")
+        info.UseShellExecute = False
+        info.RedirectStandardOutput = True
+        m_Server = Process.Start(info)
+        AddHandler m_Server.OutputDataReceived, Sub(sender, e)
+                                                    If e.Data IsNot Nothing Then SyncLock m_ServerLines : m_ServerLines.Add(e.Data) : End SyncLock
+                                                End Sub
+        m_Server.BeginOutputReadLine()
+        Assert.True(WaitFor(Function() ServerLines().Count > 0, 20000), "the deploy server did not start")
+        SetConfig(Nothing, "http://127.0.0.1:" & port & "/AppDeploy/AppDeployWS.asmx")
+    End Sub
+
+    ' The packages the server has sent, as "GET Name Version".
+    Public Function ServerLines() As List(Of String)
+        SyncLock m_ServerLines
+            Return m_ServerLines.FindAll(Function(line) line.StartsWith("GET "))
+        End SyncLock
+    End Function
+
+    ' A file the launcher keeps in isolated storage, or Nothing.
+    Public Function IsoFile(ByVal name As String) As String
+        For Each found As String In Directory.GetFiles(Home, name, SearchOption.AllDirectories)
+            Return found
+        Next
+        Return Nothing
+    End Function
+
+    Public Function IsoSettings(ByVal name As String) As String
+        Dim file As String = IsoFile(name)
+        Return If(file Is Nothing, "", IO.File.ReadAllText(file))
+    End Function
+
+    Public Function FrameworkStarted() As Boolean
+        ' The bracket keeps the pattern from matching the shell that runs pgrep.
+        Return Shell("pgrep -f " & Path.Combine(InstallFolder, "CalvavioFramework[.]exe")).Length > 0
+    End Function
+
+    Public Shared Function WaitFor(ByVal condition As Func(Of Boolean), ByVal milliseconds As Integer) As Boolean
+        Dim watch As Stopwatch = Stopwatch.StartNew()
+        Do Until condition()
+            If watch.ElapsedMilliseconds > milliseconds Then Return False
+            Thread.Sleep(200)
+        Loop
+        Return True
+    End Function
+
+    Public Shared Shadows Function Shell(ByVal command As String) As String
+        Dim info As New ProcessStartInfo("/bin/sh", "-c """ & command.Replace("""", "\""") & """")
+        info.UseShellExecute = False
+        info.RedirectStandardOutput = True
+        Using child As Process = Process.Start(info)
+            Dim output As String = child.StandardOutput.ReadToEnd()
+            child.WaitForExit()
+            Return output.Trim()
+        End Using
+    End Function
+
+    ' Waits for a window with exactly this title and returns its id.
+    Public Shared Function WaitWindow(ByVal title As String) As String
+        Dim id As String = ""
+        Assert.True(WaitFor(Function()
+                                id = Shell("xdotool search --name '^" & title & "$' | head -1")
+                                Return id.Length > 0
+                            End Function, 30000), "no window """ & title & """")
+        Return id
+    End Function
+
+    ' Types text, when given, into the window and presses Enter.
+    Public Shared Sub Answer(ByVal window As String, ByVal text As String)
+        Thread.Sleep(500)
+        Shell("xdotool windowfocus " & window)
+        Thread.Sleep(300)
+        If text.Length > 0 Then Shell("xdotool type '" & text & "'")
+        Shell("xdotool key Return")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Shell("pkill -f " & Root & "[/]")
+        If m_Server IsNot Nothing AndAlso Not m_Server.HasExited Then m_Server.Kill()
+        Shell("rm -rf " & Root)
+    End Sub
+
+End Class
