@@ -46,7 +46,7 @@ Public Class LauncherTests
             run.SetLicenceInRegistry(Licence)
             run.SetConfig("RunOffline", "True")
             run.RunLauncher()
-            Sandbox.Shell("pkill -f " & run.Root & "[/]")
+            run.EndFramework()
             Directory.Delete(run.Registry, True)
             run.RunLauncher()
             Assert.True(Sandbox.WaitFor(AddressOf run.FrameworkStarted, 20000), "the main program was not started")

@@ -23,9 +23,11 @@ Public Class Sandbox
         Dim built As String = Path.Combine(RepoRoot, "002_CyroRix", "src", "bin", "Debug", "net48")
         Directory.CreateDirectory(InstallFolder)
         Directory.CreateDirectory(Home)
-        For Each name As String In New String() {"CyroRix.exe", "CyroRix.exe.config", "libuser32.so", "CalvavioFramework.exe"}
+        For Each name As String In New String() {"CyroRix.exe", "libuser32.so", "CalvavioFramework.exe"}
             File.Copy(Path.Combine(built, name), Path.Combine(InstallFolder, name))
         Next
+        ' The config as it ships, whatever a hand-run may have changed in the build's copy.
+        File.Copy(Path.Combine(RepoRoot, "002_CyroRix", "src", "App.config"), Path.Combine(InstallFolder, "CyroRix.exe.config"))
     End Sub
 
     ' Writes a value in the run's Mono registry, under HKEY_LOCAL_MACHINE.
@@ -97,7 +99,7 @@ Public Class Sandbox
                                                     If e.Data IsNot Nothing Then SyncLock m_ServerLines : m_ServerLines.Add(e.Data) : End SyncLock
                                                 End Sub
         m_Server.BeginOutputReadLine()
-        Assert.True(WaitFor(Function() ServerLines().Count > 0, 20000), "the deploy server did not start")
+        Assert.True(WaitFor(Function() m_ServerLines.Count > 0, 20000), "the deploy server did not start")
         SetConfig(Nothing, "http://127.0.0.1:" & port & "/AppDeploy/AppDeployWS.asmx")
     End Sub
 
@@ -125,6 +127,11 @@ Public Class Sandbox
         ' The bracket keeps the pattern from matching the shell that runs pgrep.
         Return Shell("pgrep -f " & Path.Combine(InstallFolder, "CalvavioFramework[.]exe")).Length > 0
     End Function
+
+    ' Ends the main program's stand-in, whose window would make the next start end at once.
+    Public Sub EndFramework()
+        Shell("pkill -f " & Path.Combine(InstallFolder, "CalvavioFramework[.]exe"))
+    End Sub
 
     Public Shared Function WaitFor(ByVal condition As Func(Of Boolean), ByVal milliseconds As Integer) As Boolean
         Dim watch As Stopwatch = Stopwatch.StartNew()
