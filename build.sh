@@ -8,7 +8,7 @@ make -s -C stubs/native
 if [ "$1" = test ]; then
     runner=$(find ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472 -name xunit.console.exe)
     if [ -z "$DISPLAY" ]; then
-        exec xvfb-run -a -s "-screen 0 1024x768x24" mono "$runner" tests/bin/Debug/net48/Tests.dll -parallel none -noshadow
+        exec xvfb-run -a -s "-screen 0 1024x768x24" mono "$runner" tests/bin/Debug/net48/Tests.dll -parallel none -appdomains denied
     fi
-    exec mono "$runner" tests/bin/Debug/net48/Tests.dll -parallel none -noshadow
+    exec mono "$runner" tests/bin/Debug/net48/Tests.dll -parallel none -appdomains denied
 fi

@@ -11,7 +11,7 @@ Imports Xunit
 Public Class Sandbox
     Implements IDisposable
 
-    Public Shared ReadOnly RepoRoot As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", ".."))
+    Public Shared ReadOnly RepoRoot As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(Sandbox).Assembly.Location), "..", "..", "..", ".."))
     Public ReadOnly Root As String = Path.Combine(Path.GetTempPath(), "calvavio-" & Guid.NewGuid().ToString("N"))
     Public ReadOnly InstallFolder As String = Path.Combine(Root, "install")
     Public ReadOnly Home As String = Path.Combine(Root, "home")
@@ -173,8 +173,8 @@ Public Class Sandbox
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        If m_Server IsNot Nothing Then m_Server.Kill()
         Shell("pkill -f " & Root & "[/]")
-        If m_Server IsNot Nothing AndAlso Not m_Server.HasExited Then m_Server.Kill()
         Shell("rm -rf " & Root)
     End Sub
 
