@@ -30,12 +30,12 @@ Public Class HelpFunctions
         Dim folder As String = Path.GetDirectoryName(Path.GetFullPath(localZipFile))
         Using archive As ZipArchive = ZipFile.OpenRead(localZipFile)
             For Each entry As ZipArchiveEntry In archive.Entries
-                Dim target As String = Path.Combine(folder, entry.FullName)
+                Dim destination As String = Path.Combine(folder, entry.FullName)
                 If entry.Name.Length = 0 Then
-                    Directory.CreateDirectory(target)
+                    Directory.CreateDirectory(destination)
                 Else
-                    Directory.CreateDirectory(Path.GetDirectoryName(target))
-                    entry.ExtractToFile(target, True)
+                    Directory.CreateDirectory(Path.GetDirectoryName(destination))
+                    entry.ExtractToFile(destination, True)
                 End If
             Next
         End Using
