@@ -123,9 +123,10 @@ Public Class Sandbox
         Return If(file Is Nothing, "", IO.File.ReadAllText(file))
     End Function
 
+    ' Whether the main program's stand-in runs from the install folder and shows its window.
     Public Function FrameworkStarted() As Boolean
         ' The bracket keeps the pattern from matching the shell that runs pgrep.
-        Return Shell("pgrep -f " & Path.Combine(InstallFolder, "CalvavioFramework[.]exe")).Length > 0
+        Return Shell("pgrep -f " & Path.Combine(InstallFolder, "CalvavioFramework[.]exe")).Length > 0 AndAlso Shell("xdotool search --name '^Calvavio Start$'").Length > 0
     End Function
 
     ' Ends the main program's stand-in, whose window would make the next start end at once.
