@@ -41,16 +41,21 @@ Public Class Sandbox
         SetRegistryValue("Software\Calvavio Fastighetssystem AB\Vsoc\Settings", "LicenseNumber", licence)
     End Sub
 
-    ' Sets an appSettings value, or with a null key the deploy server's address, in the launcher's config.
+    ' Sets an appSettings value in the launcher's config.
     Public Sub SetConfig(ByVal key As String, ByVal value As String)
+        EditConfig(Sub(config) CType(config.SelectSingleNode("//appSettings/add[@key='" & key & "']"), XmlElement).SetAttribute("value", value))
+    End Sub
+
+    ' Points the launcher at a deploy server.
+    Public Sub SetServiceAddress(ByVal address As String)
+        EditConfig(Sub(config) config.SelectSingleNode("//setting[@name='CyroRix_AppDeploy_AppDeployWS']/value").InnerText = address)
+    End Sub
+
+    Private Sub EditConfig(ByVal edit As Action(Of XmlDocument))
         Dim file As String = Path.Combine(InstallFolder, "CyroRix.exe.config")
         Dim config As New XmlDocument()
         config.Load(file)
-        If key Is Nothing Then
-            config.SelectSingleNode("//setting[@name='CyroRix_AppDeploy_AppDeployWS']/value").InnerText = value
-        Else
-            CType(config.SelectSingleNode("//appSettings/add[@key='" & key & "']"), XmlElement).SetAttribute("value", value)
-        End If
+        edit(config)
         config.Save(file)
     End Sub
 
@@ -100,7 +105,7 @@ Public Class Sandbox
                                                 End Sub
         m_Server.BeginOutputReadLine()
         Assert.True(WaitFor(Function() m_ServerLines.Count > 0, 20000), "the deploy server did not start")
-        SetConfig(Nothing, "http://127.0.0.1:" & port & "/AppDeploy/AppDeployWS.asmx")
+        SetServiceAddress("http://127.0.0.1:" & port & "/AppDeploy/AppDeployWS.asmx")
     End Sub
 
     ' The packages the server has sent, as "GET Name Version".
@@ -131,7 +136,14 @@ Public Class Sandbox
 
     ' Ends the main program's stand-in, whose window would make the next start end at once.
     Public Sub EndFramework()
-        Shell("pkill -f " & Path.Combine(InstallFolder, "CalvavioFramework[.]exe"))
+        EndProcesses(Path.Combine(InstallFolder, "CalvavioFramework[.]exe"))
+    End Sub
+
+    ' Ends the processes whose command line matches and waits until they are gone. A bracket in
+    ' the pattern keeps it from matching the shell that runs pkill.
+    Private Shared Sub EndProcesses(ByVal pattern As String)
+        Shell("pkill -f " & pattern)
+        Assert.True(WaitFor(Function() Shell("pgrep -f " & pattern).Length = 0, 20000), "still running: " & pattern)
     End Sub
 
     Public Shared Function WaitFor(ByVal condition As Func(Of Boolean), ByVal milliseconds As Integer) As Boolean
@@ -175,7 +187,7 @@ Public Class Sandbox
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If m_Server IsNot Nothing Then m_Server.Kill()
-        Shell("pkill -f " & Root & "[/]")
+        EndProcesses(Root & "[/]")
         Shell("rm -rf " & Root)
     End Sub
 

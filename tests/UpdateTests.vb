@@ -107,7 +107,7 @@ Public Class UpdateTests
     Public Sub AnUnreachableServerIsLoggedAndTheStartGoesOn()
         Using run As New Sandbox()
             run.SetLicenceInRegistry(LauncherTests.Licence)
-            run.SetConfig(Nothing, "http://127.0.0.1:9/AppDeploy/AppDeployWS.asmx")
+            run.SetServiceAddress("http://127.0.0.1:9/AppDeploy/AppDeployWS.asmx")
             run.RunLauncher()
             Dim log() As String = File.ReadAllLines(Path.Combine(run.InstallFolder, "NorneTor.log"))
             Assert.True(Date.Now - Date.Parse(log(0)) < TimeSpan.FromMinutes(5), log(0))
