@@ -32,11 +32,11 @@ Public Class LauncherTests
             File.Delete(options)
             run.RunLauncher()
             Assert.Null(run.IsoFile("CalvavioFrameWork.frmUserOptions.config"))
-            Assert.Equal("1", Sandbox.Shell("pgrep -c -f " & Path.Combine(run.InstallFolder, "CalvavioFramework[.]exe")))
+            Assert.Equal(1, run.FrameworkCount())
 
             File.WriteAllText(options, "chkAllowMultipleInstances=True" & vbLf)
             run.RunLauncher()
-            Assert.True(Sandbox.WaitFor(Function() Sandbox.Shell("pgrep -c -f " & Path.Combine(run.InstallFolder, "CalvavioFramework[.]exe")) = "2", 20000))
+            Assert.True(Sandbox.WaitFor(Function() run.FrameworkCount() = 2, 20000))
         End Using
     End Sub
 

@@ -128,10 +128,15 @@ Public Class Sandbox
         Return If(file Is Nothing, "", IO.File.ReadAllText(file))
     End Function
 
+    ' How many of the main program's stand-ins run from the install folder.
+    Public Function FrameworkCount() As Integer
+        ' The bracket keeps the pattern from matching the shell that runs pgrep.
+        Return CInt(Shell("pgrep -c -f " & Path.Combine(InstallFolder, "CalvavioFramework[.]exe")))
+    End Function
+
     ' Whether the main program's stand-in runs from the install folder and shows its window.
     Public Function FrameworkStarted() As Boolean
-        ' The bracket keeps the pattern from matching the shell that runs pgrep.
-        Return Shell("pgrep -f " & Path.Combine(InstallFolder, "CalvavioFramework[.]exe")).Length > 0 AndAlso Shell("xdotool search --name '^Calvavio Start$'").Length > 0
+        Return FrameworkCount() > 0 AndAlso Shell("xdotool search --name '^Calvavio Start$'").Length > 0
     End Function
 
     ' Ends the main program's stand-in, whose window would make the next start end at once.

@@ -77,13 +77,12 @@ Module Server
         Dim ns As String = operation.NamespaceURI
         Dim guidElement As XmlNode = operation.Item("GUID", ns)
         Dim guid As String = If(guidElement Is Nothing, "", guidElement.InnerText)
-        Dim known As Boolean = ReadTable("customers.xml", "Customers").Select("GUID = '" & guid.Replace("'", "''") & "'").Length > 0
 
         Dim result As DataSet = Nothing
         Select Case operation.LocalName
             Case "CustomerCurrentVersionsEx"
                 ' A GUID the server does not know gets no data set at all.
-                If known Then
+                If ReadTable("customers.xml", "Customers").Select("GUID = '" & guid.Replace("'", "''") & "'").Length > 0 Then
                     Dim types As New Dictionary(Of String, Type)
                     For Each name As String In New String() {"Major", "Minor", "Build", "Revision"}
                         types(name) = GetType(Integer)
