@@ -171,11 +171,11 @@ Public Class Sandbox
         End Using
     End Function
 
-    ' Waits for a window with exactly this title and returns its id.
+    ' Waits for a shown window with exactly this title and returns its id.
     Public Shared Function WaitWindow(ByVal title As String) As String
         Dim id As String = ""
         Assert.True(WaitFor(Function()
-                                id = Shell("xdotool search --name '^" & title & "$' | head -1")
+                                id = Shell("xdotool search --onlyvisible --name '^" & title & "$' | head -1")
                                 Return id.Length > 0
                             End Function, 30000), "no window """ & title & """")
         Return id

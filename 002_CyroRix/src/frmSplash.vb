@@ -138,7 +138,9 @@ Public Class frmSplash
 			Me.lblProgress.Text = "Calvavio Start startas, var god vänta..."
 
 			' StartStuff runs synchronously on the UI thread. Showing the form here, plus the
-			' DoEvents calls, keeps the labels painted.
+			' DoEvents calls, keeps the labels painted. Visible is already True during Load, so the
+			' form is hidden first: Show then maps it at once (Mono maps it only after Load ends).
+			Me.Hide()
 			Me.Show()
 
 			Dim executingAssembly As System.Reflection.Assembly = System.Reflection.Assembly.GetExecutingAssembly()
