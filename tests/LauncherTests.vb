@@ -70,4 +70,16 @@ Public Class LauncherTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AnInstallFolderTheUserCannotWriteInEndsTheStart()
+        Using run As New Sandbox()
+            Dim launcher As Process = run.StartLauncherAsNobody()
+            ' Mono writes the "ä" of the title into WM_NAME in more bytes than one, so the pattern
+            ' leaves it open.
+            Sandbox.Answer(Sandbox.WaitWindow("Calvavio Start, r.*ttigheter saknas"), "")
+            Assert.True(launcher.WaitForExit(20000), "the launcher did not end")
+            Assert.Equal(0, run.FrameworkCount())
+        End Using
+    End Sub
+
 End Class

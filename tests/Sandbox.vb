@@ -59,8 +59,12 @@ Public Class Sandbox
         config.Save(file)
     End Sub
 
-    Private Function Start(ByVal program As String, ByVal arguments As String, ByVal folder As String) As Process
+    Private Function Start(ByVal program As String, ByVal arguments As String, ByVal folder As String, Optional ByVal asNobody As Boolean = False) As Process
         Dim info As New ProcessStartInfo("mono", """" & program & """ " & arguments)
+        If asNobody Then
+            info = New ProcessStartInfo("setpriv", "--reuid=nobody --regid=nogroup --clear-groups mono " & info.Arguments)
+            info.EnvironmentVariables("XAUTHORITY") = Path.Combine(Home, ".Xauthority")
+        End If
         info.UseShellExecute = False
         info.WorkingDirectory = folder
         info.EnvironmentVariables("HOME") = Home
@@ -73,6 +77,16 @@ Public Class Sandbox
     ' Starts the launcher from its install folder, as its shortcut does.
     Public Function StartLauncher() As Process
         Return Start(Path.Combine(InstallFolder, "CyroRix.exe"), "", InstallFolder)
+    End Function
+
+    ' Starts the launcher from its install folder as the user nobody, who owns the home folder
+    ' and the registry but may not write in the root-owned install folder.
+    Public Function StartLauncherAsNobody() As Process
+        Directory.CreateDirectory(Registry)
+        Dim display As String = If(Environment.GetEnvironmentVariable("XAUTHORITY"), Path.Combine(Environment.GetEnvironmentVariable("HOME"), ".Xauthority"))
+        If File.Exists(display) Then File.Copy(display, Path.Combine(Home, ".Xauthority"))
+        Shell("chmod 755 " & Root & " " & InstallFolder & " && chown -R nobody:nogroup " & Home & " " & Registry)
+        Return Start(Path.Combine(InstallFolder, "CyroRix.exe"), "", InstallFolder, True)
     End Function
 
     ' Runs the launcher and asserts that it ends on its own.
