@@ -29,7 +29,7 @@ Public Class GarnoMexTests
     Public Sub InstallModeWritesTheNineFontsAndKeepsAValueAlreadyThere()
         Using run As New Sandbox()
             run.SetRegistryValue(FontsKey, "Accushi 12 V1.0", "OLD.FON")
-            Dim garnoMex As Process = run.RunGarnoMex("""" & FontFolder(run) & """ -x")
+            run.RunGarnoMex("""" & FontFolder(run) & """ -x")
             Dim values As String = FontValues(run)
             Assert.Equal(9, ValueCount(values))
             Assert.Contains(">O7_LIST.FON<", values)

@@ -13,12 +13,13 @@ Public Class UpdateTests
         File.Copy(Path.Combine(ExampleData, "customers.xml"), Path.Combine(data, "customers.xml"))
         Dim rows As New Text.StringBuilder("<Versions>")
         For Each version As String In versions
-            Dim name As String = version.Split(" "c)(0)
-            Dim parts() As String = version.Split(" "c)(1).Split("."c)
+            Dim fields() As String = version.Split(" "c)
+            Dim name As String = fields(0)
+            Dim parts() As String = fields(1).Split("."c)
             rows.Append("<CustomerCurrentVersions><CustomerGUID>" & LauncherTests.Licence & "</CustomerGUID><Name>" & name & "</Name><DisplayName>" & name & "</DisplayName><Assembly>" & name & ".dll</Assembly><PrivatePath></PrivatePath>")
             rows.Append("<Major>" & parts(0) & "</Major><Minor>" & parts(1) & "</Minor><Build>" & parts(2) & "</Build><Revision>" & parts(3) & "</Revision></CustomerCurrentVersions>")
             If Array.IndexOf(missing, name) = -1 Then
-                Dim package As String = Path.Combine(data, "packages", name, version.Split(" "c)(1))
+                Dim package As String = Path.Combine(data, "packages", name, fields(1))
                 Directory.CreateDirectory(package)
                 File.WriteAllText(Path.Combine(package, name & ".txt"), version)
             End If
