@@ -26,16 +26,23 @@ Public Class GarnoMexTests
     End Function
 
     <Fact>
-    Public Sub InstallModeWritesTheNineFontsAndKeepsAValueAlreadyThere()
+    Public Sub InstallModeWritesTheFontsItAddsKeepsAValueAlreadyThereAndRetriesAFailedFont()
         Using run As New Sandbox()
             run.SetRegistryValue(FontsKey, "Accushi 12 V1.0", "OLD.FON")
-            run.RunGarnoMex("""" & FontFolder(run) & """ -x")
+            Dim folder As String = FontFolder(run)
+            File.WriteAllText(Path.Combine(folder, "PASSWORD.FON"), "no font")
+            run.RunGarnoMex("""" & folder & """ -x")
             Dim values As String = FontValues(run)
-            Assert.Equal(9, ValueCount(values))
+            Assert.Equal(8, ValueCount(values))
             Assert.Contains(">O7_LIST.FON<", values)
             Assert.Contains(">SLROCR-B.FON<", values)
             Assert.Contains(">OLD.FON<", values)
             Assert.DoesNotContain(">ACCUSHI.FON<", values)
+            Assert.DoesNotContain(">PASSWORD.FON<", values)
+
+            File.Copy("/usr/share/fonts/truetype/dejavu/DejaVuSans.ttf", Path.Combine(folder, "PASSWORD.FON"), True)
+            run.RunGarnoMex("""" & folder & """ -x")
+            Assert.Contains(">PASSWORD.FON<", FontValues(run))
         End Using
     End Sub
 

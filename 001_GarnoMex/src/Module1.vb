@@ -73,6 +73,8 @@ ByVallpszResourceFile As String, ByVal lpszFontFile As String, ByVal lpszCurrent
                 p.Start()
             End If
         Catch ex As Exception
+            Console.Error.WriteLine(ex.Message)
+            Environment.ExitCode = 1
         End Try
     End Sub
 
@@ -91,17 +93,19 @@ ByVallpszResourceFile As String, ByVal lpszFontFile As String, ByVal lpszCurrent
         Dim CurrReg As String = RegXP.GetValue(fontname, "")
 
         'OK no entry in the registry, so lets try to put the font in and put a registry entry in
+        ' only once it is added, so a font that fails is tried again on the next run
         If CurrReg.Length = 0 Then
-            RegXP.SetValue(fontname, filename)
             Try
                 Dim i As Integer = Module1.AddFontResource(S)
                 If i > 0 Then
                     RegXP.SetValue(fontname, filename)
                 End If
+                RegXP.Close()
                 Return i
             Catch e As Exception
             End Try
         End If
+        RegXP.Close()
 
         Return 0
     End Function
