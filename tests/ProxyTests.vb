@@ -23,7 +23,7 @@ Public Class ProxyTests
     End Sub
 
     <Fact>
-    Public Sub TheSavedChoiceComesBackInANewDialogsProxy()
+    Public Sub TheSavedChoiceComesBackInANewDialogsProxyUntilItIsCleared()
         Choose(True, True, True)
         Assert.Null(New frmAskWebServiceProxy().Proxy)
 
@@ -44,6 +44,11 @@ Public Class ProxyTests
         Dim systemProxy As Net.IWebProxy = New frmAskWebServiceProxy().Proxy
         Dim server As New Uri("http://dotnettools.example/")
         Assert.Equal(Net.WebRequest.GetSystemWebProxy().GetProxy(server), systemProxy.GetProxy(server))
+
+        ' Clearing a saved bypass gives the Internet Options proxy again.
+        Choose(True, False, False)
+        Call New frmAskWebServiceProxy().clearSettings()
+        Assert.NotNull(New frmAskWebServiceProxy().Proxy)
     End Sub
 
     <Fact>

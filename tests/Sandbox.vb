@@ -79,14 +79,14 @@ Public Class Sandbox
         Return Start(Path.Combine(InstallFolder, "CyroRix.exe"), "", InstallFolder)
     End Function
 
-    ' Starts the launcher from its install folder as the user nobody, who owns the home folder
-    ' and the registry but may not write in the root-owned install folder.
+    ' Starts the launcher from the home folder as the user nobody, who owns the home folder and
+    ' the registry but may not write in the root-owned install folder.
     Public Function StartLauncherAsNobody() As Process
         Directory.CreateDirectory(Registry)
         Dim display As String = If(Environment.GetEnvironmentVariable("XAUTHORITY"), Path.Combine(Environment.GetEnvironmentVariable("HOME"), ".Xauthority"))
         If File.Exists(display) Then File.Copy(display, Path.Combine(Home, ".Xauthority"))
         Shell("chmod 755 " & Root & " " & InstallFolder & " && chown -R nobody:nogroup " & Home & " " & Registry)
-        Return Start(Path.Combine(InstallFolder, "CyroRix.exe"), "", InstallFolder, True)
+        Return Start(Path.Combine(InstallFolder, "CyroRix.exe"), "", Home, True)
     End Function
 
     ' Runs the launcher and asserts that it ends on its own.

@@ -77,6 +77,7 @@ Public Class UpdateTests
             Assert.Equal(New String() {"GET CalvavioHyra 4.12.1.5", "GET CalvavioReports 4.13.0.0"}, run.ServerLines().ToArray())
             Dim hyra As DataRow = SavedVersions(run).CustomerCurrentVersions.Select("Name='CalvavioHyra'")(0)
             Assert.Equal(New Object() {4, 12, 0, 0}, New Object() {hyra("Major"), hyra("Minor"), hyra("Build"), hyra("Revision")})
+            Assert.Empty(SavedVersions(run).CustomerCurrentVersions.Select("Name='CalvavioFramework'"))
             Assert.False(File.Exists(Path.Combine(run.InstallFolder, "CalvavioFramework.zip")))
             Assert.False(File.Exists(Path.Combine(roaming, "syncfusion.grid.xml")))
             Assert.False(File.Exists(Path.Combine(local, "syncfusionDocking.dat")))
@@ -114,6 +115,26 @@ Public Class UpdateTests
             Assert.True(Date.Now - Date.Parse(log(0)) < TimeSpan.FromMinutes(5), log(0))
             Assert.StartsWith("Felmeddelande: System.Net.WebException", log(2))
             Assert.True(Sandbox.WaitFor(AddressOf run.FrameworkStarted, 20000), "the main program was not started")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AManualInstallThatCannotFetchTheListSaysSoAndCancels()
+        Using run As New Sandbox()
+            ' The install dialog runs in this process; its server address is pointed at a closed port.
+            Dim settings As Configuration.SettingsBase = GetType(CyroRix.frmInstall).Assembly.GetType("CyroRix.My.MySettings").GetProperty("Default").GetValue(Nothing)
+            settings("CyroRix_AppDeploy_AppDeployWS") = "http://127.0.0.1:9/AppDeploy/AppDeployWS.asmx"
+            Using splash As New Windows.Forms.Form, install As New CyroRix.frmInstall
+                install.SplashForm = splash
+                install.ProgressLabel = New Windows.Forms.Label
+                install.Path = run.InstallFolder
+                install.LicenseNumber = LauncherTests.Licence
+                Dim message As Threading.Tasks.Task = Threading.Tasks.Task.Run(Sub() Sandbox.Answer(Sandbox.WaitWindow("Calvavio Start, fel vid uppgradering"), ""))
+                install.btnOk_Click(Nothing, Nothing)
+                message.Wait()
+                Assert.Equal(Windows.Forms.DialogResult.Cancel, install.DialogResult)
+            End Using
+            Assert.False(File.Exists(Path.Combine(run.InstallFolder, "AppversionsNova.xml")))
         End Using
     End Sub
 

@@ -219,7 +219,7 @@ m_strProxyDomain)
         Dim Settings As New IsoStoreSettings(m_strEntryAssemblyName + ".webservice.config")
 
         Try
-            Settings.WriteSetting("ProxyBypass", "")
+            Settings.WriteSetting("ProxyBypass", CStr(False))
             Settings.WriteSetting("ProxySettings", CStr(False))
             Settings.WriteSetting("ProxyAuthenticate", CStr(False))
             Settings.WriteSetting("ProxyServer", "")

@@ -85,16 +85,17 @@ Public Class frmInstall
         Me.SplashForm.BringToFront()
 
         ' DialogResult is set to OK before any work, so the caller sees OK even when downloads
-        ' fail.
+        ' fail; only a failed fetch of the list below turns it to Cancel.
         Me.DialogResult = Windows.Forms.DialogResult.OK
         ' The text box wins over the LicenseNumber property, so an edit by the user is what gets
         ' sent.
         m_LicNumber = txtLicense.Text
         Dim ws As New AppDeploy.AppDeployWS
-        ' In a manual run (AutomaticUpdate False) the list is fetched here. If the fetch fails,
-        ' m_Apps is Nothing, so nothing is installed and no file is written. m_AppsCurrent starts
-        ' empty, so every module counts as missing locally and gets downloaded. In an automatic
-        ' run the caller must set Apps and AppsCurrent first.
+        ' In a manual run (AutomaticUpdate False) the list is fetched here. If the fetch fails or
+        ' the server does not know the licence number, the error is shown and m_Apps is Nothing, so
+        ' nothing is installed and no file is written. m_AppsCurrent starts empty, so every module
+        ' counts as missing locally and gets downloaded. In an automatic run the caller must set
+        ' Apps and AppsCurrent first.
         If m_Start = False Then
             Dim ws2 As New AppDeploy.AppDeployWS
             Try
@@ -102,8 +103,11 @@ Public Class frmInstall
                 frmProxy.StartPosition = FormStartPosition.CenterScreen
                 ws2.Proxy = frmProxy.Proxy
                 m_Apps = ws2.CustomerCurrentVersionsEx(Me.LicenseNumber, "")
+                If m_Apps Is Nothing Then Throw New ArgumentException("Licensnumret är okänt.")
             Catch ex As Exception
                 m_Apps = Nothing
+                Me.DialogResult = Windows.Forms.DialogResult.Cancel
+                MessageBox.Show("Kunde inte hämta uppgraderingar." & vbCrLf & vbCrLf & "Felmeddelande: " & ex.Message, "Calvavio Start, fel vid uppgradering", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End Try
             m_AppsCurrent = New AppDeploy.CustomerCurrentVersionsExDS
         End If
@@ -258,13 +262,14 @@ Public Class frmInstall
                         End If
                     Else
                         'Denna skulle kunna ha installerats men det gick inte på grund av någon anledning
-                        If (CalvavioStartVersionTooOlder OrElse CalvavioStartVersionTooOlder47 OrElse CalvavioStartNotInstallInProgress) Then
+                        If (CalvavioStartVersionTooOlder OrElse CalvavioStartVersionTooOlder47 OrElse CalvavioStartNotInstallInProgress OrElse r.Name = "CalvavioFramework") Then
                             'Vi ska ta bort told modul-version ur listan av tillgängliga modul-versioner då den inte är tillänglig
                             Dim CurrentRows As AppDeploy.CustomerCurrentVersionsExDS.CustomerCurrentVersionsRow() = CType(m_AppsCurrent.CustomerCurrentVersions.Select("Name='" & r.Name & "'"), AppDeploy.CustomerCurrentVersionsExDS.CustomerCurrentVersionsRow())
                             ' The flags add up over the loop. Once one is set, every later row
                             ' that is not installed is rolled back to its local version, or
                             ' deleted if there is none, so the saved list shows only what is
-                            ' actually installed.
+                            ' actually installed. The framework, which sets no flag when its
+                            ' Major is below 4, is always rolled back.
                             If CurrentRows.Length > 0 Then
                                 r.Major = CurrentRows(0).Major
                                 r.Minor = CurrentRows(0).Minor

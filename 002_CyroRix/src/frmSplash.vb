@@ -191,9 +191,9 @@ Public Class frmSplash
 		' Kontrollera att nuvarande Windows-användare har skrivrättigheter till katalogen där Calvavio Start kommer att installeras.
 		' Ett enkelt sätt teste är att lokalt göra en temporär katalog och ett filnamn. Det är säkert. 
 		Try
-			' The name is relative, so the test runs in the current working directory. The tick
+			' The name is made in the install folder, whatever the working directory. The tick
 			' count makes the name unique for each start.
-			Dim path2 As String = "~" & Now.Ticks.ToString & ".temp"
+			Dim path2 As String = IO.Path.Combine(path, "~" & Now.Ticks.ToString & ".temp")
 			System.IO.File.Create(path2).Close()
 			System.IO.File.Delete(path2)
 			' Directory.Delete fails on a non-empty folder, and that failure, like any other here,
@@ -288,7 +288,7 @@ Public Class frmSplash
 					Dim fs As System.IO.FileStream
 					' File.Create overwrites, so the log keeps only the latest failure. Errors
 					' while logging are ignored.
-					fs = System.IO.File.Create("NorneTor.log")
+					fs = System.IO.File.Create(IO.Path.Combine(path, "NorneTor.log"))
 					Dim log As New System.IO.StreamWriter(fs)
 					log.WriteLine(DateAndTime.Now.ToString)
 					log.WriteLine("Kunde inte kontakta http://dotnettools.calvavio.example för att kontrollera om det finns nya uppgraderingar. Kontakta systemadministratören för hjälp med att åtgärda problemet.")
