@@ -75,9 +75,10 @@ Public Class UpdateTests
             Assert.True(launcher.WaitForExit(30000), "the launcher did not end")
 
             Assert.Equal(New String() {"GET CalvavioHyra 4.12.1.5", "GET CalvavioReports 4.13.0.0"}, run.ServerLines().ToArray())
-            Dim hyra As DataRow = SavedVersions(run).CustomerCurrentVersions.Select("Name='CalvavioHyra'")(0)
+            Dim saved As CyroRix.AppDeploy.CustomerCurrentVersionsExDS = SavedVersions(run)
+            Dim hyra As DataRow = saved.CustomerCurrentVersions.Select("Name='CalvavioHyra'")(0)
             Assert.Equal(New Object() {4, 12, 0, 0}, New Object() {hyra("Major"), hyra("Minor"), hyra("Build"), hyra("Revision")})
-            Assert.Empty(SavedVersions(run).CustomerCurrentVersions.Select("Name='CalvavioFramework'"))
+            Assert.Empty(saved.CustomerCurrentVersions.Select("Name='CalvavioFramework'"))
             Assert.False(File.Exists(Path.Combine(run.InstallFolder, "CalvavioFramework.zip")))
             Assert.False(File.Exists(Path.Combine(roaming, "syncfusion.grid.xml")))
             Assert.False(File.Exists(Path.Combine(local, "syncfusionDocking.dat")))
