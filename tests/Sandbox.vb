@@ -20,14 +20,14 @@ Public Class Sandbox
     Private m_ServerLines As New List(Of String)
 
     Public Sub New()
-        Dim built As String = Path.Combine(RepoRoot, "002_CyroRix", "src", "bin", "Debug", "net48")
+        Dim built As String = Path.Combine(RepoRoot, "CyroRix", "bin", "Debug", "net48")
         Directory.CreateDirectory(InstallFolder)
         Directory.CreateDirectory(Home)
         For Each name As String In New String() {"CyroRix.exe", "libuser32.so", "CalvavioFramework.exe"}
             File.Copy(Path.Combine(built, name), Path.Combine(InstallFolder, name))
         Next
         ' The config as it ships, whatever a hand-run may have changed in the build's copy.
-        File.Copy(Path.Combine(RepoRoot, "002_CyroRix", "src", "App.config"), Path.Combine(InstallFolder, "CyroRix.exe.config"))
+        File.Copy(Path.Combine(RepoRoot, "CyroRix", "App.config"), Path.Combine(InstallFolder, "CyroRix.exe.config"))
     End Sub
 
     ' Writes a value in the run's Mono registry, under HKEY_LOCAL_MACHINE.
@@ -96,7 +96,7 @@ Public Class Sandbox
     End Sub
 
     Public Function RunGarnoMex(ByVal arguments As String) As Process
-        Dim program As String = Path.Combine(RepoRoot, "001_GarnoMex", "src", "bin", "Debug", "net48", "GarnoMex.exe")
+        Dim program As String = Path.Combine(RepoRoot, "GarnoMex", "bin", "Debug", "net48", "GarnoMex.exe")
         Dim garnoMex As Process = Start(program, arguments, Root)
         Assert.True(garnoMex.WaitForExit(30000), "GarnoMex did not end")
         Return garnoMex
