@@ -1,630 +1,902 @@
 Option Strict Off
 Option Explicit On
 
-
 Namespace AppDeploy
+
+' The typed data set's own members: its Customers table with the constructor, the columns, the
+' row access and the row events that InitClass and the generated rows use.
 Partial Public Class CustomersDS
     Inherits DataSet
-    
-    Partial Public Class CustomersRow
-        Inherits DataRow
-        
-        ''' <summary>
-        ''' DebuggerNonUserCode lets the debugger step over these accessors when only user code is
-        ''' shown. GeneratedCode names the typed dataset generator, and hand edits to this file are
-        ''' lost when that generator writes it again.
-        ''' </summary>
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property VEKServicesInfo() As String
+
+    Private tableCustomers As CustomersDataTable
+
+    Public Sub New()
+        MyBase.New()
+        Me.DataSetName = "CustomersDS"
+        Me.tableCustomers = New CustomersDataTable()
+        MyBase.Tables.Add(Me.tableCustomers)
+    End Sub
+
+    Public ReadOnly Property Customers() As CustomersDataTable
+        Get
+            Return Me.tableCustomers
+        End Get
+    End Property
+
+    Public Delegate Sub CustomersRowChangeEventHandler(ByVal sender As Object, ByVal e As CustomersRowChangeEvent)
+
+    Partial Public Class CustomersDataTable
+        Inherits DataTable
+        Implements IEnumerable
+
+        Private columnId As DataColumn
+        Private columnGUID As DataColumn
+        Private columnName As DataColumn
+        Private columnDescription As DataColumn
+        Private columnAlfatester As DataColumn
+        Private columnBetatester As DataColumn
+        Private columnSMS As DataColumn
+        Private columnContact1Name As DataColumn
+        Private columnContact1Mail As DataColumn
+        Private columnContact2Name As DataColumn
+        Private columnContact2Mail As DataColumn
+        Private columnJeevesId As DataColumn
+        Private columnIsInternal As DataColumn
+        Private columnESS200License As DataColumn
+        Private columnCompanyId As DataColumn
+        Private columnDocumentSystemUsername As DataColumn
+        Private columnDocumentSystemPassword As DataColumn
+        Private columnDBServer As DataColumn
+        Private columnDBName As DataColumn
+        Private columnWSFServer As DataColumn
+        Private columnWSFSite As DataColumn
+        Private columnWSFUrl As DataColumn
+        Private columnMobileServer As DataColumn
+        Private columnMobileSite As DataColumn
+        Private columnMobileUrl As DataColumn
+        Private columnWebFelanServer As DataColumn
+        Private columnWebFelanSite As DataColumn
+        Private columnWebFelanUrl As DataColumn
+        Private columnRedimoServer As DataColumn
+        Private columnRedimoSite As DataColumn
+        Private columnRedimoUrl As DataColumn
+        Private columnDokArkPath As DataColumn
+        Private columnContactFstghSys As DataColumn
+        Private columnConnectionFstghSys As DataColumn
+        Private columnDBServerEnergy As DataColumn
+        Private columnAppServerEnergy As DataColumn
+        Private columnLockmanager As DataColumn
+        Private columnLicense As DataColumn
+        Private columnWebEssServer As DataColumn
+        Private columnWebEssSite As DataColumn
+        Private columnWebEssUrl As DataColumn
+        Private columnContactMediaSys As DataColumn
+        Private columnConnectionMediaSys As DataColumn
+        Private columnDBVersion As DataColumn
+        Private columnOSWSF As DataColumn
+        Private columnOSMobile As DataColumn
+        Private columnOSWebFelan As DataColumn
+        Private columnOSRedimo As DataColumn
+        Private columnMobileServerProtocol As DataColumn
+        Private columnMobileServerServerName As DataColumn
+        Private columnMobileServerPath As DataColumn
+        Private columnMobileServerUser As DataColumn
+        Private columnMobileServerPwd As DataColumn
+        Private columnMobileServerUserDomain As DataColumn
+        Private columnDocumentSystemBariumApiKey As DataColumn
+        Private columnPhoneNumberString As DataColumn
+        Private columnEnergiWebUrl As DataColumn
+        Private columnEnergiWebServer As DataColumn
+        Private columnEnergiWebDisk As DataColumn
+        Private columnIsCloudCustomer As DataColumn
+        Private columnMarknadServer As DataColumn
+        Private columnMarknadPath As DataColumn
+        Private columnMarknadURL As DataColumn
+        Private columnIsTestCustomer As DataColumn
+        Private columnSiteName As DataColumn
+        Private columnCloudCategory As DataColumn
+        Private columnVEKServer As DataColumn
+        Private columnVEKDatabase As DataColumn
+        Private columnVEKDatabaseServer As DataColumn
+        Private columnPortalServer As DataColumn
+        Private columnPortalDatabase As DataColumn
+        Private columnPortalDatabaseServer As DataColumn
+        Private columnArenaDBServer As DataColumn
+        Private columnArenaDBName As DataColumn
+        Private columnArenaDatabaseServer As DataColumn
+        Private columnIntegrationsServer As DataColumn
+        Private columnIntegrationsPath As DataColumn
+        Private columnVEKServicesServer As DataColumn
+        Private columnVEKServicesSite As DataColumn
+        Private columnVEKServicesURL As DataColumn
+        Private columnVEKServicesInfo As DataColumn
+        Private columnCalvavioEkonomiServer As DataColumn
+        Private columnCalvavioEkonomiSite As DataColumn
+        Private columnCalvavioEkonomiURL As DataColumn
+        Private columnPCService As DataColumn
+        Private columnPCPort As DataColumn
+        Private columnPCServer As DataColumn
+        Private columnCloudArena As DataColumn
+        Private columnCloudPortal As DataColumn
+        Private columnCloudFastighet As DataColumn
+        Private columnCloud3L As DataColumn
+        Private columnNotify2Path As DataColumn
+        Private columnNotify2Service As DataColumn
+        Private columnNotify2Server As DataColumn
+        Private columnPortalSite As DataColumn
+        Private columnPortalAppServer As DataColumn
+        Private columnTreLTimeURL As DataColumn
+        Private columnTreLTimeSite As DataColumn
+        Private columnTreLTimeServer As DataColumn
+        Private columnWCFURL As DataColumn
+        Private columnWCFPath As DataColumn
+        Private columnWCFSite As DataColumn
+        Private columnWCFServer As DataColumn
+        Private columnFstghSite As DataColumn
+        Private columnNotifyServer As DataColumn
+        Private columnNotifyService As DataColumn
+        Private columnNotifyPath As DataColumn
+        Private columnCalvavioIdentityDatabase As DataColumn
+        Private columnCalvavioIdentityName As DataColumn
+        Private columnPP7MasterDatabase As DataColumn
+        Private columnPP7DbServer As DataColumn
+        Private columnPP7WebServer As DataColumn
+        Private columnCalvavioIdentityURL As DataColumn
+        Private columnTFAppCustName As DataColumn
+        Private columnTFAppFirebaseConfig As DataColumn
+        Private columnIntegrationsService As DataColumn
+        Private columnIsTerminated As DataColumn
+        Private columnPwaURL As DataColumn
+        Private columnPP7SubDomains As DataColumn
+        Private columnPP7Config As DataColumn
+
+        Public Event CustomersRowChanging As CustomersRowChangeEventHandler
+        Public Event CustomersRowChanged As CustomersRowChangeEventHandler
+        Public Event CustomersRowDeleting As CustomersRowChangeEventHandler
+        Public Event CustomersRowDeleted As CustomersRowChangeEventHandler
+
+        Public Sub New()
+            MyBase.New("Customers")
+            Me.InitClass()
+        End Sub
+
+        Public ReadOnly Property Count() As Integer
             Get
-                ' Only the read is guarded. The setter below has no Try, so a failure while
-                ' writing is never wrapped in StrongTypingException.
-                Try 
-                    ' A DBNull cell makes this CType to String raise InvalidCastException, which
-                    ' the catch below turns into StrongTypingException. An empty string is a real
-                    ' stored value and comes back as "" with no error. So the only case that fails
-                    ' here is DBNull, not a zero-length text.
-                    Return CType(Me(Me.tableCustomers.VEKServicesInfoColumn),String)
-                Catch e As InvalidCastException
-                    ' Every InvalidCastException from the cast is rewrapped with a message naming
-                    ' DBNull. The original exception is passed as the inner exception, so look at
-                    ' InnerException for the underlying conversion error. Exceptions of other
-                    ' types, such as those from reading a deleted row, are not caught and reach
-                    ' the caller as they are.
-                    Throw New StrongTypingException("The value for column 'VEKServicesInfo' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.Rows.Count
             End Get
-            Set
-                ' The value is written through the DataRow indexer. The column's constraints and
-                ' the table's ColumnChanging and ColumnChanged events therefore apply, and any
-                ' exception they raise reaches the caller, since the setter catches nothing. The
-                ' write changes the row's current version only; the original version stays until
-                ' AcceptChanges runs on the row, table or dataset.
-                Me(Me.tableCustomers.VEKServicesInfoColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property CalvavioEkonomiServer() As String
+
+        Default Public ReadOnly Property Item(ByVal index As Integer) As CustomersRow
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.CalvavioEkonomiServerColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'CalvavioEkonomiServer' in table 'Customers' is DBNull.", e)
-                End Try
+                Return CType(Me.Rows(index), CustomersRow)
             End Get
-            Set
-                Me(Me.tableCustomers.CalvavioEkonomiServerColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property CalvavioEkonomiSite() As String
+
+        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator()
+        End Function
+
+        Friend ReadOnly Property IdColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.CalvavioEkonomiSiteColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'CalvavioEkonomiSite' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnId
             End Get
-            Set
-                Me(Me.tableCustomers.CalvavioEkonomiSiteColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property CalvavioEkonomiURL() As String
+
+        Friend ReadOnly Property GUIDColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.CalvavioEkonomiURLColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'CalvavioEkonomiURL' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnGUID
             End Get
-            Set
-                Me(Me.tableCustomers.CalvavioEkonomiURLColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property PCService() As String
+
+        Friend ReadOnly Property NameColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.PCServiceColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'PCService' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnName
             End Get
-            Set
-                Me(Me.tableCustomers.PCServiceColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property PCPort() As String
+
+        Friend ReadOnly Property DescriptionColumn() As DataColumn
             Get
-                Try 
-                    ' The port is stored and returned as text, so a stored "8080" comes back as
-                    ' the string "8080", not a number. Any range check or numeric conversion falls
-                    ' to the caller.
-                    Return CType(Me(Me.tableCustomers.PCPortColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'PCPort' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnDescription
             End Get
-            Set
-                Me(Me.tableCustomers.PCPortColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property PCServer() As String
+
+        Friend ReadOnly Property AlfatesterColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.PCServerColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'PCServer' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnAlfatester
             End Get
-            Set
-                Me(Me.tableCustomers.PCServerColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property CloudArena() As String
+
+        Friend ReadOnly Property BetatesterColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.CloudArenaColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'CloudArena' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnBetatester
             End Get
-            Set
-                Me(Me.tableCustomers.CloudArenaColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property CloudPortal() As String
+
+        Friend ReadOnly Property SMSColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.CloudPortalColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'CloudPortal' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnSMS
             End Get
-            Set
-                Me(Me.tableCustomers.CloudPortalColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property CloudFastighet() As String
+
+        Friend ReadOnly Property Contact1NameColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.CloudFastighetColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'CloudFastighet' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnContact1Name
             End Get
-            Set
-                Me(Me.tableCustomers.CloudFastighetColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Cloud3L() As String
+
+        Friend ReadOnly Property Contact1MailColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.Cloud3LColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'Cloud3L' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnContact1Mail
             End Get
-            Set
-                Me(Me.tableCustomers.Cloud3LColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Notify2Path() As String
+
+        Friend ReadOnly Property Contact2NameColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.Notify2PathColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'Notify2Path' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnContact2Name
             End Get
-            Set
-                Me(Me.tableCustomers.Notify2PathColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Notify2Service() As String
+
+        Friend ReadOnly Property Contact2MailColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.Notify2ServiceColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'Notify2Service' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnContact2Mail
             End Get
-            Set
-                Me(Me.tableCustomers.Notify2ServiceColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Notify2Server() As String
+
+        Friend ReadOnly Property JeevesIdColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.Notify2ServerColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'Notify2Server' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnJeevesId
             End Get
-            Set
-                Me(Me.tableCustomers.Notify2ServerColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property PortalSite() As String
+
+        Friend ReadOnly Property IsInternalColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.PortalSiteColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'PortalSite' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnIsInternal
             End Get
-            Set
-                Me(Me.tableCustomers.PortalSiteColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property PortalAppServer() As String
+
+        Friend ReadOnly Property ESS200LicenseColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.PortalAppServerColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'PortalAppServer' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnESS200License
             End Get
-            Set
-                Me(Me.tableCustomers.PortalAppServerColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TreLTimeURL() As String
+
+        Friend ReadOnly Property CompanyIdColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.TreLTimeURLColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'TreLTimeURL' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnCompanyId
             End Get
-            Set
-                Me(Me.tableCustomers.TreLTimeURLColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TreLTimeSite() As String
+
+        Friend ReadOnly Property DocumentSystemUsernameColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.TreLTimeSiteColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'TreLTimeSite' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnDocumentSystemUsername
             End Get
-            Set
-                Me(Me.tableCustomers.TreLTimeSiteColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TreLTimeServer() As String
+
+        Friend ReadOnly Property DocumentSystemPasswordColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.TreLTimeServerColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'TreLTimeServer' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnDocumentSystemPassword
             End Get
-            Set
-                Me(Me.tableCustomers.TreLTimeServerColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property WCFURL() As String
+
+        Friend ReadOnly Property DBServerColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.WCFURLColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'WCFURL' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnDBServer
             End Get
-            Set
-                Me(Me.tableCustomers.WCFURLColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property WCFPath() As String
+
+        Friend ReadOnly Property DBNameColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.WCFPathColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'WCFPath' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnDBName
             End Get
-            Set
-                Me(Me.tableCustomers.WCFPathColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property WCFSite() As String
+
+        Friend ReadOnly Property WSFServerColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.WCFSiteColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'WCFSite' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnWSFServer
             End Get
-            Set
-                Me(Me.tableCustomers.WCFSiteColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property WCFServer() As String
+
+        Friend ReadOnly Property WSFSiteColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.WCFServerColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'WCFServer' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnWSFSite
             End Get
-            Set
-                Me(Me.tableCustomers.WCFServerColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property FstghSite() As String
+
+        Friend ReadOnly Property WSFUrlColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.FstghSiteColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'FstghSite' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnWSFUrl
             End Get
-            Set
-                Me(Me.tableCustomers.FstghSiteColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property NotifyServer() As String
+
+        Friend ReadOnly Property MobileServerColumn() As DataColumn
             Get
-                Try 
-                    ' A server name is returned exactly as stored. The row does not trim it, check
-                    ' that the host exists, or join it with the matching service or path column;
-                    ' any such work falls to the caller.
-                    Return CType(Me(Me.tableCustomers.NotifyServerColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'NotifyServer' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnMobileServer
             End Get
-            Set
-                Me(Me.tableCustomers.NotifyServerColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property NotifyService() As String
+
+        Friend ReadOnly Property MobileSiteColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.NotifyServiceColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'NotifyService' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnMobileSite
             End Get
-            Set
-                Me(Me.tableCustomers.NotifyServiceColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property NotifyPath() As String
+
+        Friend ReadOnly Property MobileUrlColumn() As DataColumn
             Get
-                Try 
-                    ' Path columns are plain text as well. No separator is added or removed, so
-                    ' callers that join a path to a server or site name must handle slashes
-                    ' themselves.
-                    Return CType(Me(Me.tableCustomers.NotifyPathColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'NotifyPath' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnMobileUrl
             End Get
-            Set
-                Me(Me.tableCustomers.NotifyPathColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property CalvavioIdentityDatabase() As String
+
+        Friend ReadOnly Property WebFelanServerColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.CalvavioIdentityDatabaseColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'CalvavioIdentityDatabase' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnWebFelanServer
             End Get
-            Set
-                Me(Me.tableCustomers.CalvavioIdentityDatabaseColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property CalvavioIdentityName() As String
+
+        Friend ReadOnly Property WebFelanSiteColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.CalvavioIdentityNameColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'CalvavioIdentityName' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnWebFelanSite
             End Get
-            Set
-                Me(Me.tableCustomers.CalvavioIdentityNameColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property PP7MasterDatabase() As String
+
+        Friend ReadOnly Property WebFelanUrlColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.PP7MasterDatabaseColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'PP7MasterDatabase' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnWebFelanUrl
             End Get
-            Set
-                Me(Me.tableCustomers.PP7MasterDatabaseColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property PP7DbServer() As String
+
+        Friend ReadOnly Property RedimoServerColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.PP7DbServerColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'PP7DbServer' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnRedimoServer
             End Get
-            Set
-                Me(Me.tableCustomers.PP7DbServerColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property PP7WebServer() As String
+
+        Friend ReadOnly Property RedimoSiteColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.PP7WebServerColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'PP7WebServer' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnRedimoSite
             End Get
-            Set
-                Me(Me.tableCustomers.PP7WebServerColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property CalvavioIdentityURL() As String
+
+        Friend ReadOnly Property RedimoUrlColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.CalvavioIdentityURLColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'CalvavioIdentityURL' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnRedimoUrl
             End Get
-            Set
-                Me(Me.tableCustomers.CalvavioIdentityURLColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TFAppCustName() As String
+
+        Friend ReadOnly Property DokArkPathColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.TFAppCustNameColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'TFAppCustName' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnDokArkPath
             End Get
-            Set
-                Me(Me.tableCustomers.TFAppCustNameColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property TFAppFirebaseConfig() As String
+
+        Friend ReadOnly Property ContactFstghSysColumn() As DataColumn
             Get
-                Try 
-                    ' The configuration is returned exactly as the stored string. Nothing here
-                    ' parses or checks any structure inside it.
-                    Return CType(Me(Me.tableCustomers.TFAppFirebaseConfigColumn),String)
-                Catch e As InvalidCastException
-                    ' The message is split only for line length; the two pieces join into the same
-                    ' wording the other columns use.
-                    Throw New StrongTypingException("The value for column 'TFAppFirebaseConfig' in table 'Customers' is DBNull"& _ 
-                            ".", e)
-                End Try
+                Return Me.columnContactFstghSys
             End Get
-            Set
-                Me(Me.tableCustomers.TFAppFirebaseConfigColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property IntegrationsService() As String
+
+        Friend ReadOnly Property ConnectionFstghSysColumn() As DataColumn
             Get
-                Try 
-                    Return CType(Me(Me.tableCustomers.IntegrationsServiceColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'IntegrationsService' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnConnectionFstghSys
             End Get
-            Set
-                Me(Me.tableCustomers.IntegrationsServiceColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property IsTerminated() As Boolean
+
+        Friend ReadOnly Property DBServerEnergyColumn() As DataColumn
             Get
-                Try 
-                    ' Unlike the String columns, a Boolean has no empty value to fall back on, so
-                    ' a DBNull IsTerminated is never read as False. The cast throws and the catch
-                    ' below raises StrongTypingException as for the text columns. Callers who want
-                    ' a default must test the cell with the row's IsNull method before reading
-                    ' this property.
-                    Return CType(Me(Me.tableCustomers.IsTerminatedColumn),Boolean)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'IsTerminated' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnDBServerEnergy
             End Get
-            Set
-                ' Assigning here replaces any DBNull in the cell. After one successful write, the
-                ' getter above no longer throws for this row.
-                Me(Me.tableCustomers.IsTerminatedColumn) = value
-            End Set
         End Property
-        
-        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property PwaURL() As String
+
+        Friend ReadOnly Property AppServerEnergyColumn() As DataColumn
             Get
-                Try 
-                    ' This URL column follows the same read rule as every text column in the row:
-                    ' DBNull throws, while an empty or malformed address is returned unchanged and
-                    ' unchecked.
-                    Return CType(Me(Me.tableCustomers.PwaURLColumn),String)
-                Catch e As InvalidCastException
-                    Throw New StrongTypingException("The value for column 'PwaURL' in table 'Customers' is DBNull.", e)
-                End Try
+                Return Me.columnAppServerEnergy
             End Get
-            Set
-                Me(Me.tableCustomers.PwaURLColumn) = value
-            End Set
         End Property
-        
+
+        Friend ReadOnly Property LockmanagerColumn() As DataColumn
+            Get
+                Return Me.columnLockmanager
+            End Get
+        End Property
+
+        Friend ReadOnly Property LicenseColumn() As DataColumn
+            Get
+                Return Me.columnLicense
+            End Get
+        End Property
+
+        Friend ReadOnly Property WebEssServerColumn() As DataColumn
+            Get
+                Return Me.columnWebEssServer
+            End Get
+        End Property
+
+        Friend ReadOnly Property WebEssSiteColumn() As DataColumn
+            Get
+                Return Me.columnWebEssSite
+            End Get
+        End Property
+
+        Friend ReadOnly Property WebEssUrlColumn() As DataColumn
+            Get
+                Return Me.columnWebEssUrl
+            End Get
+        End Property
+
+        Friend ReadOnly Property ContactMediaSysColumn() As DataColumn
+            Get
+                Return Me.columnContactMediaSys
+            End Get
+        End Property
+
+        Friend ReadOnly Property ConnectionMediaSysColumn() As DataColumn
+            Get
+                Return Me.columnConnectionMediaSys
+            End Get
+        End Property
+
+        Friend ReadOnly Property DBVersionColumn() As DataColumn
+            Get
+                Return Me.columnDBVersion
+            End Get
+        End Property
+
+        Friend ReadOnly Property OSWSFColumn() As DataColumn
+            Get
+                Return Me.columnOSWSF
+            End Get
+        End Property
+
+        Friend ReadOnly Property OSMobileColumn() As DataColumn
+            Get
+                Return Me.columnOSMobile
+            End Get
+        End Property
+
+        Friend ReadOnly Property OSWebFelanColumn() As DataColumn
+            Get
+                Return Me.columnOSWebFelan
+            End Get
+        End Property
+
+        Friend ReadOnly Property OSRedimoColumn() As DataColumn
+            Get
+                Return Me.columnOSRedimo
+            End Get
+        End Property
+
+        Friend ReadOnly Property MobileServerProtocolColumn() As DataColumn
+            Get
+                Return Me.columnMobileServerProtocol
+            End Get
+        End Property
+
+        Friend ReadOnly Property MobileServerServerNameColumn() As DataColumn
+            Get
+                Return Me.columnMobileServerServerName
+            End Get
+        End Property
+
+        Friend ReadOnly Property MobileServerPathColumn() As DataColumn
+            Get
+                Return Me.columnMobileServerPath
+            End Get
+        End Property
+
+        Friend ReadOnly Property MobileServerUserColumn() As DataColumn
+            Get
+                Return Me.columnMobileServerUser
+            End Get
+        End Property
+
+        Friend ReadOnly Property MobileServerPwdColumn() As DataColumn
+            Get
+                Return Me.columnMobileServerPwd
+            End Get
+        End Property
+
+        Friend ReadOnly Property MobileServerUserDomainColumn() As DataColumn
+            Get
+                Return Me.columnMobileServerUserDomain
+            End Get
+        End Property
+
+        Friend ReadOnly Property DocumentSystemBariumApiKeyColumn() As DataColumn
+            Get
+                Return Me.columnDocumentSystemBariumApiKey
+            End Get
+        End Property
+
+        Friend ReadOnly Property PhoneNumberStringColumn() As DataColumn
+            Get
+                Return Me.columnPhoneNumberString
+            End Get
+        End Property
+
+        Friend ReadOnly Property EnergiWebUrlColumn() As DataColumn
+            Get
+                Return Me.columnEnergiWebUrl
+            End Get
+        End Property
+
+        Friend ReadOnly Property EnergiWebServerColumn() As DataColumn
+            Get
+                Return Me.columnEnergiWebServer
+            End Get
+        End Property
+
+        Friend ReadOnly Property EnergiWebDiskColumn() As DataColumn
+            Get
+                Return Me.columnEnergiWebDisk
+            End Get
+        End Property
+
+        Friend ReadOnly Property IsCloudCustomerColumn() As DataColumn
+            Get
+                Return Me.columnIsCloudCustomer
+            End Get
+        End Property
+
+        Friend ReadOnly Property MarknadServerColumn() As DataColumn
+            Get
+                Return Me.columnMarknadServer
+            End Get
+        End Property
+
+        Friend ReadOnly Property MarknadPathColumn() As DataColumn
+            Get
+                Return Me.columnMarknadPath
+            End Get
+        End Property
+
+        Friend ReadOnly Property MarknadURLColumn() As DataColumn
+            Get
+                Return Me.columnMarknadURL
+            End Get
+        End Property
+
+        Friend ReadOnly Property IsTestCustomerColumn() As DataColumn
+            Get
+                Return Me.columnIsTestCustomer
+            End Get
+        End Property
+
+        Friend ReadOnly Property SiteNameColumn() As DataColumn
+            Get
+                Return Me.columnSiteName
+            End Get
+        End Property
+
+        Friend ReadOnly Property CloudCategoryColumn() As DataColumn
+            Get
+                Return Me.columnCloudCategory
+            End Get
+        End Property
+
+        Friend ReadOnly Property VEKServerColumn() As DataColumn
+            Get
+                Return Me.columnVEKServer
+            End Get
+        End Property
+
+        Friend ReadOnly Property VEKDatabaseColumn() As DataColumn
+            Get
+                Return Me.columnVEKDatabase
+            End Get
+        End Property
+
+        Friend ReadOnly Property VEKDatabaseServerColumn() As DataColumn
+            Get
+                Return Me.columnVEKDatabaseServer
+            End Get
+        End Property
+
+        Friend ReadOnly Property PortalServerColumn() As DataColumn
+            Get
+                Return Me.columnPortalServer
+            End Get
+        End Property
+
+        Friend ReadOnly Property PortalDatabaseColumn() As DataColumn
+            Get
+                Return Me.columnPortalDatabase
+            End Get
+        End Property
+
+        Friend ReadOnly Property PortalDatabaseServerColumn() As DataColumn
+            Get
+                Return Me.columnPortalDatabaseServer
+            End Get
+        End Property
+
+        Friend ReadOnly Property ArenaDBServerColumn() As DataColumn
+            Get
+                Return Me.columnArenaDBServer
+            End Get
+        End Property
+
+        Friend ReadOnly Property ArenaDBNameColumn() As DataColumn
+            Get
+                Return Me.columnArenaDBName
+            End Get
+        End Property
+
+        Friend ReadOnly Property ArenaDatabaseServerColumn() As DataColumn
+            Get
+                Return Me.columnArenaDatabaseServer
+            End Get
+        End Property
+
+        Friend ReadOnly Property IntegrationsServerColumn() As DataColumn
+            Get
+                Return Me.columnIntegrationsServer
+            End Get
+        End Property
+
+        Friend ReadOnly Property IntegrationsPathColumn() As DataColumn
+            Get
+                Return Me.columnIntegrationsPath
+            End Get
+        End Property
+
+        Friend ReadOnly Property VEKServicesServerColumn() As DataColumn
+            Get
+                Return Me.columnVEKServicesServer
+            End Get
+        End Property
+
+        Friend ReadOnly Property VEKServicesSiteColumn() As DataColumn
+            Get
+                Return Me.columnVEKServicesSite
+            End Get
+        End Property
+
+        Friend ReadOnly Property VEKServicesURLColumn() As DataColumn
+            Get
+                Return Me.columnVEKServicesURL
+            End Get
+        End Property
+
+        Friend ReadOnly Property VEKServicesInfoColumn() As DataColumn
+            Get
+                Return Me.columnVEKServicesInfo
+            End Get
+        End Property
+
+        Friend ReadOnly Property CalvavioEkonomiServerColumn() As DataColumn
+            Get
+                Return Me.columnCalvavioEkonomiServer
+            End Get
+        End Property
+
+        Friend ReadOnly Property CalvavioEkonomiSiteColumn() As DataColumn
+            Get
+                Return Me.columnCalvavioEkonomiSite
+            End Get
+        End Property
+
+        Friend ReadOnly Property CalvavioEkonomiURLColumn() As DataColumn
+            Get
+                Return Me.columnCalvavioEkonomiURL
+            End Get
+        End Property
+
+        Friend ReadOnly Property PCServiceColumn() As DataColumn
+            Get
+                Return Me.columnPCService
+            End Get
+        End Property
+
+        Friend ReadOnly Property PCPortColumn() As DataColumn
+            Get
+                Return Me.columnPCPort
+            End Get
+        End Property
+
+        Friend ReadOnly Property PCServerColumn() As DataColumn
+            Get
+                Return Me.columnPCServer
+            End Get
+        End Property
+
+        Friend ReadOnly Property CloudArenaColumn() As DataColumn
+            Get
+                Return Me.columnCloudArena
+            End Get
+        End Property
+
+        Friend ReadOnly Property CloudPortalColumn() As DataColumn
+            Get
+                Return Me.columnCloudPortal
+            End Get
+        End Property
+
+        Friend ReadOnly Property CloudFastighetColumn() As DataColumn
+            Get
+                Return Me.columnCloudFastighet
+            End Get
+        End Property
+
+        Friend ReadOnly Property Cloud3LColumn() As DataColumn
+            Get
+                Return Me.columnCloud3L
+            End Get
+        End Property
+
+        Friend ReadOnly Property Notify2PathColumn() As DataColumn
+            Get
+                Return Me.columnNotify2Path
+            End Get
+        End Property
+
+        Friend ReadOnly Property Notify2ServiceColumn() As DataColumn
+            Get
+                Return Me.columnNotify2Service
+            End Get
+        End Property
+
+        Friend ReadOnly Property Notify2ServerColumn() As DataColumn
+            Get
+                Return Me.columnNotify2Server
+            End Get
+        End Property
+
+        Friend ReadOnly Property PortalSiteColumn() As DataColumn
+            Get
+                Return Me.columnPortalSite
+            End Get
+        End Property
+
+        Friend ReadOnly Property PortalAppServerColumn() As DataColumn
+            Get
+                Return Me.columnPortalAppServer
+            End Get
+        End Property
+
+        Friend ReadOnly Property TreLTimeURLColumn() As DataColumn
+            Get
+                Return Me.columnTreLTimeURL
+            End Get
+        End Property
+
+        Friend ReadOnly Property TreLTimeSiteColumn() As DataColumn
+            Get
+                Return Me.columnTreLTimeSite
+            End Get
+        End Property
+
+        Friend ReadOnly Property TreLTimeServerColumn() As DataColumn
+            Get
+                Return Me.columnTreLTimeServer
+            End Get
+        End Property
+
+        Friend ReadOnly Property WCFURLColumn() As DataColumn
+            Get
+                Return Me.columnWCFURL
+            End Get
+        End Property
+
+        Friend ReadOnly Property WCFPathColumn() As DataColumn
+            Get
+                Return Me.columnWCFPath
+            End Get
+        End Property
+
+        Friend ReadOnly Property WCFSiteColumn() As DataColumn
+            Get
+                Return Me.columnWCFSite
+            End Get
+        End Property
+
+        Friend ReadOnly Property WCFServerColumn() As DataColumn
+            Get
+                Return Me.columnWCFServer
+            End Get
+        End Property
+
+        Friend ReadOnly Property FstghSiteColumn() As DataColumn
+            Get
+                Return Me.columnFstghSite
+            End Get
+        End Property
+
+        Friend ReadOnly Property NotifyServerColumn() As DataColumn
+            Get
+                Return Me.columnNotifyServer
+            End Get
+        End Property
+
+        Friend ReadOnly Property NotifyServiceColumn() As DataColumn
+            Get
+                Return Me.columnNotifyService
+            End Get
+        End Property
+
+        Friend ReadOnly Property NotifyPathColumn() As DataColumn
+            Get
+                Return Me.columnNotifyPath
+            End Get
+        End Property
+
+        Friend ReadOnly Property CalvavioIdentityDatabaseColumn() As DataColumn
+            Get
+                Return Me.columnCalvavioIdentityDatabase
+            End Get
+        End Property
+
+        Friend ReadOnly Property CalvavioIdentityNameColumn() As DataColumn
+            Get
+                Return Me.columnCalvavioIdentityName
+            End Get
+        End Property
+
+        Friend ReadOnly Property PP7MasterDatabaseColumn() As DataColumn
+            Get
+                Return Me.columnPP7MasterDatabase
+            End Get
+        End Property
+
+        Friend ReadOnly Property PP7DbServerColumn() As DataColumn
+            Get
+                Return Me.columnPP7DbServer
+            End Get
+        End Property
+
+        Friend ReadOnly Property PP7WebServerColumn() As DataColumn
+            Get
+                Return Me.columnPP7WebServer
+            End Get
+        End Property
+
+        Friend ReadOnly Property CalvavioIdentityURLColumn() As DataColumn
+            Get
+                Return Me.columnCalvavioIdentityURL
+            End Get
+        End Property
+
+        Friend ReadOnly Property TFAppCustNameColumn() As DataColumn
+            Get
+                Return Me.columnTFAppCustName
+            End Get
+        End Property
+
+        Friend ReadOnly Property TFAppFirebaseConfigColumn() As DataColumn
+            Get
+                Return Me.columnTFAppFirebaseConfig
+            End Get
+        End Property
+
+        Friend ReadOnly Property IntegrationsServiceColumn() As DataColumn
+            Get
+                Return Me.columnIntegrationsService
+            End Get
+        End Property
+
+        Friend ReadOnly Property IsTerminatedColumn() As DataColumn
+            Get
+                Return Me.columnIsTerminated
+            End Get
+        End Property
+
+        Friend ReadOnly Property PwaURLColumn() As DataColumn
+            Get
+                Return Me.columnPwaURL
+            End Get
+        End Property
     End Class
-    
+
+    Public Class CustomersRowChangeEvent
+        Inherits EventArgs
+
+        Private eventRow As CustomersRow
+        Private eventAction As DataRowAction
+
+        Public Sub New(ByVal row As CustomersRow, ByVal action As DataRowAction)
+            MyBase.New()
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+    End Class
 End Class
+
 End Namespace
