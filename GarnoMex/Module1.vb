@@ -13,8 +13,7 @@ Module Module1
 
     Private WithEvents m_Timer As Timer
     Private m_fontpath As String
-    Private Declare Function CreateScalableFontResource Lib "gdi32" Alias "CreateScalableFontResourceA" (ByVal fHidden As Integer, ByVal _
-ByVallpszResourceFile As String, ByVal lpszFontFile As String, ByVal lpszCurrentPath As String) As Integer
+    Private Declare Function CreateScalableFontResource Lib "gdi32" Alias "CreateScalableFontResourceA" (ByVal fHidden As Integer, ByVal lpszResourceFile As String, ByVal lpszFontFile As String, ByVal lpszCurrentPath As String) As Integer
     Private Declare Function AddFontResource Lib "gdi32" Alias "AddFontResourceA" (ByVal lpFileName As String) As Integer
     Private Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
 
@@ -23,11 +22,11 @@ ByVallpszResourceFile As String, ByVal lpszFontFile As String, ByVal lpszCurrent
 
     Sub Main(ByVal CmdArgs() As String)
         Try
-            Dim IsVisual = False
+            Dim InstallMode = False
             For Each CmdArg In CmdArgs
                 ' Any argument beginning with -x selects install mode, whatever its position.
                 If CmdArg.StartsWith("-x") Then
-                    IsVisual = True
+                    InstallMode = True
                 End If
             Next
 
@@ -35,7 +34,7 @@ ByVallpszResourceFile As String, ByVal lpszFontFile As String, ByVal lpszCurrent
             ' process.
             Call GetArguments(Environment.GetCommandLineArgs())
 
-            If IsVisual Then
+            If InstallMode Then
                 Try
                     m_Timer = New Timer()
                     m_Timer.Interval = 10000
@@ -43,7 +42,7 @@ ByVallpszResourceFile As String, ByVal lpszFontFile As String, ByVal lpszCurrent
                     Dim Count As Integer = 0
 
                     ' Strips surrounding double quotes so Path.Combine gets a plain folder path.
-                    m_fontpath = m_fontpath.TrimStart(Chr(34)).TrimEnd(Chr(34))
+                    m_fontpath = m_fontpath.TrimStart(ControlChars.Quote).TrimEnd(ControlChars.Quote)
 
                     Count += Module1.InstallFonts(m_fontpath, "ACCUJEN.FON", "Accujen 9,10,12 V1.0")
                     Count += Module1.InstallFonts(m_fontpath, "ACCUMON.FON", "Accumon 9,10,12 V1.0")
@@ -86,26 +85,26 @@ ByVallpszResourceFile As String, ByVal lpszFontFile As String, ByVal lpszCurrent
     Public Function InstallFonts(ByVal fontpath As String, ByVal filename As String, ByVal fontname As String) As Integer
         'SOFTWARE\Microsoft\Windows NT\CurrentVersion\Fonts
 
-        Dim S As String = System.IO.Path.Combine(fontpath, filename)
-        Dim RegXP As RegistryKey = Registry.LocalMachine.CreateSubKey(Module1.RegLocate)
+        Dim FontFile As String = System.IO.Path.Combine(fontpath, filename)
+        Dim FontsKey As RegistryKey = Registry.LocalMachine.CreateSubKey(Module1.RegLocate)
 
         ' A missing value reads as an empty string, meaning the font is not yet registered.
-        Dim CurrReg As String = RegXP.GetValue(fontname, "")
+        Dim CurrReg As String = FontsKey.GetValue(fontname, "")
 
         'OK no entry in the registry, so lets try to put the font in and put a registry entry in
         ' only once it is added, so a font that fails is tried again on the next run
         If CurrReg.Length = 0 Then
             Try
-                Dim i As Integer = Module1.AddFontResource(S)
+                Dim i As Integer = Module1.AddFontResource(FontFile)
                 If i > 0 Then
-                    RegXP.SetValue(fontname, filename)
+                    FontsKey.SetValue(fontname, filename)
                 End If
-                RegXP.Close()
+                FontsKey.Close()
                 Return i
             Catch e As Exception
             End Try
         End If
-        RegXP.Close()
+        FontsKey.Close()
 
         Return 0
     End Function
@@ -113,10 +112,7 @@ ByVallpszResourceFile As String, ByVal lpszFontFile As String, ByVal lpszCurrent
     Private Sub GetArguments(ByVal strArguments() As String)
         ' Index 0 is the program path, so an upper bound above 0 means at least one argument.
         If strArguments.GetUpperBound(0) > 0 Then
-            Dim sDrivePath As String
-            sDrivePath = strArguments(1)
-
-            m_fontpath = sDrivePath
+            m_fontpath = strArguments(1)
         Else
             End
         End If
