@@ -136,18 +136,18 @@ m_strProxyDomain)
             m_bolProxyBypass = CType(Settings.ReadSetting("ProxyBypass", "False"), Boolean)
             m_bolProxySettings = CType(Settings.ReadSetting("ProxySettings", "False"), Boolean)
             m_bolProxyAuthenticate = CType(Settings.ReadSetting("ProxyAuthenticate", "False"), Boolean)
-            m_strProxyServer = CType(Settings.ReadSetting("ProxyServer", ""), String)
-            m_strProxyPort = CType(Settings.ReadSetting("ProxyPort", ""), String)
-            m_strProxyUsername = CType(Settings.ReadSetting("ProxyUsername", ""), String)
+            m_strProxyServer = Settings.ReadSetting("ProxyServer", "")
+            m_strProxyPort = Settings.ReadSetting("ProxyPort", "")
+            m_strProxyUsername = Settings.ReadSetting("ProxyUsername", "")
             ' Decrypt stored username and password
             If m_strProxyUsername.Length > 0 Then
                 m_strProxyUsername = clsCryptoUtils.DecryptString(m_strProxyUsername)
             End If
-            m_strProxyPassword = CType(Settings.ReadSetting("ProxyPassword", ""), String)
+            m_strProxyPassword = Settings.ReadSetting("ProxyPassword", "")
             If m_strProxyPassword.Length > 0 Then
                 m_strProxyPassword = clsCryptoUtils.DecryptString(m_strProxyPassword)
             End If
-            m_strProxyDomain = CType(Settings.ReadSetting("ProxyDomain", ""), String)
+            m_strProxyDomain = Settings.ReadSetting("ProxyDomain", "")
 
             ' Bypass excludes the other two modes, so Proxy and the dialog never see custom
             ' settings or login together with bypass.

@@ -10,7 +10,7 @@ Partial Class frmInstall
         End If
         MyBase.Dispose(disposing)
     End Sub
-    Friend WithEvents btnCabcel As System.Windows.Forms.Button
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
     Friend WithEvents btnOk As System.Windows.Forms.Button
     Friend WithEvents txtLicense As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
@@ -24,19 +24,19 @@ Partial Class frmInstall
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.btnCabcel = New System.Windows.Forms.Button
+        Me.btnCancel = New System.Windows.Forms.Button
         Me.btnOk = New System.Windows.Forms.Button
         Me.txtLicense = New System.Windows.Forms.TextBox
         Me.Label2 = New System.Windows.Forms.Label
         Me.SuspendLayout()
         '
-        'btnCabcel
+        'btnCancel
         '
-        Me.btnCabcel.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.btnCabcel.Location = New System.Drawing.Point(336, 24)
-        Me.btnCabcel.Name = "btnCabcel"
-        Me.btnCabcel.TabIndex = 5
-        Me.btnCabcel.Text = "Avbryt"
+        Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnCancel.Location = New System.Drawing.Point(336, 24)
+        Me.btnCancel.Name = "btnCancel"
+        Me.btnCancel.TabIndex = 5
+        Me.btnCancel.Text = "Avbryt"
         '
         'btnOk
         '
@@ -68,7 +68,7 @@ Partial Class frmInstall
         Me.ControlBox = False
         Me.Controls.Add(Me.txtLicense)
         Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.btnCabcel)
+        Me.Controls.Add(Me.btnCancel)
         Me.Controls.Add(Me.btnOk)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Name = "frmInstall"

@@ -6,7 +6,7 @@ Public Class frmInstall
     Private m_LicNumber As String
     Public ProgressLabel As Label
     Public SplashForm As Form
-    Private m_Start As Boolean = False
+    Private m_AutomaticUpdate As Boolean = False
     Private m_ShowProxySettings As Boolean = False
     Private m_RunOffline As Boolean = False
 
@@ -58,7 +58,7 @@ Public Class frmInstall
     ''' </summary>
     Public Property AutomaticUpdate() As Boolean
         Get
-            Return m_Start
+            Return m_AutomaticUpdate
         End Get
         Set(ByVal value As Boolean)
             If value Then
@@ -67,7 +67,7 @@ Public Class frmInstall
             Else
                 Me.ShowInTaskbar = True
             End If
-            m_Start = value
+            m_AutomaticUpdate = value
         End Set
     End Property
     Public Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
@@ -75,7 +75,7 @@ Public Class frmInstall
         Dim LocalZipFile As String
         Dim UpgradeInProgress As Boolean
 
-        btnCabcel.Enabled = False
+        btnCancel.Enabled = False
         btnOk.Enabled = False
         txtLicense.Enabled = False
         ' SplashForm and ProgressLabel are used without a check and must be set before the button
@@ -96,7 +96,7 @@ Public Class frmInstall
         ' nothing is installed and no file is written. m_AppsCurrent starts empty, so every module
         ' counts as missing locally and gets downloaded. In an automatic run the caller must set
         ' Apps and AppsCurrent first.
-        If m_Start = False Then
+        If m_AutomaticUpdate = False Then
             Dim ws2 As New AppDeploy.AppDeployWS
             Try
                 Dim frmProxy As New frmAskWebServiceProxy
@@ -156,14 +156,14 @@ Public Class frmInstall
                         End If
                     End If
 
-                    Dim VS45 As Boolean = False
+                    Dim Net45Installed As Boolean = False
                     ' The Release value is compared against the minimum for the 4.5 message. If
                     ' Release is missing, the default "1" makes the check fail. Only Minor is
                     ' tested below, never Major.
                     If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\NET Framework Setup\NDP\v4\Full", "Install", 0) = 1 AndAlso Convert.ToInt32(CStr(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\NET Framework Setup\NDP\v4\Full", "Release", "1"))) >= 378389 Then
-                        VS45 = True
+                        Net45Installed = True
                     End If
-                    If VS45 = False AndAlso r.Minor >= 56 Then 'Vi har 4.5 men inte tillräckligt, utan behöver 378389
+                    If Net45Installed = False AndAlso r.Minor >= 56 Then 'Vi har 4.5 men inte tillräckligt, utan behöver 378389
                         If r.Name = "Sandon" OrElse r.Name = "SandonIntegration" OrElse r.Name = "CalvavioDokumentMall" OrElse r.Name = "CalvavioEcoPilot" OrElse r.Name = "CalvavioHyra" OrElse r.Name = "CalvavioInformation" OrElse r.Name = "CalvavioReports" OrElse r.Name = "CalvavioUnderhall" OrElse r.Name = "CalvavioTekniskForvaltning" OrElse r.Name = "CalvavioNovaModulstart" Then
                             CalvavioStartVersionTooOlderList &= r.DisplayName & " version " & r.Major & "." & r.Minor & vbCrLf
                             bAutomaticInstall = False
@@ -171,13 +171,13 @@ Public Class frmInstall
                         End If
                     End If
 
-                    Dim VS472 As Boolean = False
+                    Dim Net472Installed As Boolean = False
                     ' This is the same check with the minimum for the 4.7.2 message, for modules
                     ' with Minor 72 or higher.
                     If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\NET Framework Setup\NDP\v4\Full", "Install", 0) = 1 AndAlso Convert.ToInt32(CStr(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\Microsoft\NET Framework Setup\NDP\v4\Full", "Release", "1"))) >= 461808 Then
-                        VS472 = True
+                        Net472Installed = True
                     End If
-                    If VS472 = False AndAlso r.Minor >= 72 Then
+                    If Net472Installed = False AndAlso r.Minor >= 72 Then
                         If r.Name = "Sandon" OrElse r.Name = "SandonIntegration" OrElse r.Name = "CalvavioDokumentMall" OrElse r.Name = "CalvavioEcoPilot" OrElse r.Name = "CalvavioHyra" OrElse r.Name = "CalvavioInformation" OrElse r.Name = "CalvavioReports" OrElse r.Name = "CalvavioUnderhall" OrElse r.Name = "CalvavioTekniskForvaltning" OrElse r.Name = "CalvavioNovaModulstart" Then
                             CalvavioStartVersionTooOlderList47 &= r.DisplayName & " version " & r.Major & "." & r.Minor & vbCrLf
                             bAutomaticInstall = False

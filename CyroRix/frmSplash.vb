@@ -144,7 +144,7 @@ Public Class frmSplash
 			Me.Show()
 
 			Dim executingAssembly As System.Reflection.Assembly = System.Reflection.Assembly.GetExecutingAssembly()
-			Dim attrib As AssemblyProductAttribute = CType(Attribute.GetCustomAttribute(executingAssembly, System.Type.GetType("System.Reflection.AssemblyProductAttribute")), AssemblyProductAttribute)
+			Dim attrib As AssemblyProductAttribute = CType(Attribute.GetCustomAttribute(executingAssembly, GetType(AssemblyProductAttribute)), AssemblyProductAttribute)
 			' Shows only Major.Minor, for example 4.5 for version 4.5.2.0.
 			lblProgram.Text = executingAssembly.GetName().Version.Major & _
 				"." & _
@@ -193,16 +193,16 @@ Public Class frmSplash
 		Try
 			' The name is made in the install folder, whatever the working directory. The tick
 			' count makes the name unique for each start.
-			Dim path2 As String = IO.Path.Combine(path, "~" & Now.Ticks.ToString & ".temp")
-			System.IO.File.Create(path2).Close()
-			System.IO.File.Delete(path2)
+			Dim tempPath As String = IO.Path.Combine(path, "~" & Now.Ticks.ToString & ".temp")
+			System.IO.File.Create(tempPath).Close()
+			System.IO.File.Delete(tempPath)
 			' Directory.Delete fails on a non-empty folder, and that failure, like any other here,
 			' ends the process through the Catch below.
-			If System.IO.Directory.Exists(path2) Then
-				System.IO.Directory.Delete(path2)
+			If System.IO.Directory.Exists(tempPath) Then
+				System.IO.Directory.Delete(tempPath)
 			End If
-			System.IO.Directory.CreateDirectory(path2)
-			System.IO.Directory.Delete(path2)
+			System.IO.Directory.CreateDirectory(tempPath)
+			System.IO.Directory.Delete(tempPath)
 		Catch exWriteAccess As Exception
 			MessageBox.Show("Kan inte starta. Inloggad användare måste ha fullständiga rättigheter i katalog '" & path & "', kontakta systemadministratören för hjälp." & vbNewLine & vbNewLine & "Felmeddelande:" & vbNewLine & exWriteAccess.Message, "Calvavio Start, rättigheter saknas", MessageBoxButtons.OK, MessageBoxIcon.Information)
 			End
